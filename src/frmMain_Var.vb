@@ -116,7 +116,7 @@ Partial Friend Class frmMain
 	End Sub
 	
 	
-	Private Sub SupplyADJ_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+	Private Sub SupplyADJ_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles ADJ3V.MouseDown
 		UpdateT.Enabled = False
 	End Sub
 	
