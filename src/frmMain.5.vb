@@ -56,6 +56,7 @@ Partial Friend Class frmMain
 	End Sub
 
 	Private Sub Init()
+		Dim Supply As Byte
 		Try
 			UpdateT.Enabled = False
 			List1.Items.Clear()
@@ -66,11 +67,8 @@ Partial Friend Class frmMain
 				Exit Sub
 			End If
 
-			If USBSupply.CheckState = System.Windows.Forms.CheckState.Checked Then
-				WriteToPIC(&H70, &H10, &HFF, 0, 0, 0, 0, 2)
-			Else
-				WriteToPIC(&H70, &H10, 0, 0, 0, 0, 0, 2)
-			End If
+			If USBSupply.CheckState = System.Windows.Forms.CheckState.Checked Then Supply = &HFF
+			WriteToPIC(&H70, &H10, Supply, 0, 0, 0, 0, 2)
 			ReadPIC()
 			If ReadData(1) <> &HDD Then
 				ReInit()

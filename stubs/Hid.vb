@@ -17,11 +17,9 @@ Friend Class Hid
 		OpenBoards.Remove(handle)
 	End Sub
 
-	Function WriteOutputReport(ByVal writeHandle As Integer, ByVal report() As Byte) As Boolean
-		If Not OpenBoards.ContainsKey(writeHandle) Then Return False
-		OpenBoards(writeHandle).Run(report)
-		WriteOutputReport = True
-	End Function
+	Sub WriteOutputReport(ByVal writeHandle As Integer, ByVal report() As Byte)
+		If OpenBoards.ContainsKey(writeHandle) Then OpenBoards(writeHandle).Run(report)
+	End Sub
 
 	' The shape of frmMain's ReadInputReportDelegate.
 	Sub ReadInputReport(ByVal readHandle As Integer, ByVal hidHandle As Integer, ByVal writeHandle As Integer, ByRef myDeviceDetected As Boolean, ByRef readBuffer() As Byte, ByRef success As Boolean)
