@@ -107,7 +107,7 @@ Partial Friend Class frmMain
                 Case 0
                     'Display in HEX format
                     Fadd = &H0
-                    Ladd = &H5F
+                    Ladd = &H7F
                     ADDSpace.Text = "0h to 7Fh"
                     ByteAdd.Text = "00"
                     Add2Byte.Text = "00"
@@ -364,8 +364,6 @@ Partial Friend Class frmMain
 
         UpdateT.Enabled = False
 
-        Dim checkTime As Double
-
         Try
 
             If MyDeviceDetected = False Then
@@ -375,15 +373,10 @@ Partial Friend Class frmMain
             If MyDeviceDetected = True Then
 
                 uCReset.BackColor = Color.Red
-                ' Lets the red colour paint before the busy wait blocks the UI thread.
+                ' Lets the red colour paint before the hold blocks the UI thread.
                 System.Windows.Forms.Application.DoEvents()
 
-                ' DateAndTime.Timer counts seconds since midnight, so this holds for about one
-                ' second.
-                checkTime = Microsoft.VisualBasic.DateAndTime.Timer + 1 'hold in RESET
-
-                Do
-                Loop Until Microsoft.VisualBasic.DateAndTime.Timer >= checkTime
+                Thread.Sleep(1000) 'hold in RESET for one second
 
                 System.Windows.Forms.Application.DoEvents()
 

@@ -559,6 +559,8 @@ Partial Friend Class frmMain
 			
 		Catch ex As Exception
 			
+			HandleException(Me.Name, ex)
+			
 		End Try
 	End Sub
 	

@@ -224,6 +224,11 @@ Public Class FrmMainTests
 		Main.ByteAdd.Text = "0E"
 		Main.cmdRDByte.PerformClick()
 		Assert.Equal("1", Main.ByteData.Text)
+		'SRAM runs to 7Fh, as its range says
+		Main.ByteAdd.Text = "7F"
+		Main.ByteData.Text = "3C"
+		Main.cmdWRByte.PerformClick()
+		Assert.Equal(&H3C, Board().Memory(&HA2)(&H7F))
 
 		'Registers are read only, between the bank writes
 		Main.MemCom.SelectedIndex = 2
