@@ -25,7 +25,7 @@ Partial Friend Class frmMain
 			' Register reads (table 2) clear the bank control bit first and set it again
 			' afterwards. Both steps must bracket the access.
 			If MemCom.SelectedIndex = 2 Then    'Need to clear Register Bank control bit for all R0 to R95 Registers
-				writebyte(&HA2, 0, 0)
+				Writebyte(&HA2, 0, 0)
 			End If
 			
 			If MemCom.SelectedIndex = 1 Then    'JUST FOR SFP EEPROM collection
@@ -38,7 +38,7 @@ Partial Friend Class frmMain
 			DataBytes = readpacket(&HA2, HexAdd, 2) 'read 2 Bytes
 			
 			If MemCom.SelectedIndex = 2 Then    'Need to set Register Bank control bit for all R0 to R95 Registers
-				writebyte(&HA2, &H60, 1)
+				Writebyte(&HA2, &H60, 1)
 			End If
 			
 			Data2ByteH.Text = Hex(DataBytes(0))
@@ -65,7 +65,7 @@ Partial Friend Class frmMain
 			End If
 			
 			If MemCom.SelectedIndex = 2 Then    'Need to clear Register Bank control bit for all R0 to R95 Registers
-				writebyte(&HA2, 0, 0)
+				Writebyte(&HA2, 0, 0)
 			End If
 			
 			If MemCom.SelectedIndex = 1 Then    'JUST FOR SFP EEPROM collection
@@ -85,7 +85,7 @@ Partial Friend Class frmMain
 			End If
 			
 			If MemCom.SelectedIndex = 2 Then    'Need to set Register Bank control bit for all R0 to R95 Registers
-				writebyte(&HA2, &H60, 1)
+				Writebyte(&HA2, &H60, 1)
 			End If
 			Exit Sub
 			
@@ -468,7 +468,7 @@ Partial Friend Class frmMain
 
         myByte = binarytodec(Array1)
         ' The mode byte lives at &H80 of &HA2, the same address Button1 and Button3 use.
-        writebyte(&HA2, &H80, myByte)
+        Writebyte(&HA2, &H80, myByte)
 
         ' The written byte does not take effect until reset or power cycle.
         MsgBox("You must press reset or cycle power for settings to take effect")
@@ -479,7 +479,7 @@ Partial Friend Class frmMain
 		
 		' &H25 = 0010 0101b (32 + 4 + 1), so items 0, 2 and 5 are checked below, with item i
 		' matching bit i.
-		writebyte(&HA2, &H80, &H25)
+		Writebyte(&HA2, &H80, &H25)
 		
 		ModeR.SetItemCheckState(0, System.Windows.Forms.CheckState.Checked)
 		ModeR.SetItemCheckState(1, System.Windows.Forms.CheckState.Unchecked)
@@ -516,10 +516,7 @@ Partial Friend Class frmMain
         Next i
     End Sub
 
-    ''' <summary>
-    ''' Handles DoubleClick despite its name.
-    ''' </summary>
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.DoubleClick
+    Private Sub PictureBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.DoubleClick
 		
 		If USBSupply.CheckState = System.Windows.Forms.CheckState.Checked Then
 			MsgBox("Switching to External Supply")
