@@ -619,10 +619,8 @@ Partial Friend Class frmMain
 			Dim S As String
 			S = CType(sender, System.Windows.Forms.TextBox).Text
 			S = checkvalue(S)
-			Dim iI As Integer
 			' Values over FF overflow CByte and go to HandleException.
-			iI = CInt("&h" & S)
-			HexData = CByte(iI)
+			HexData = CByte(CInt("&h" & S))
 			' Assigning the text raises TextChanged again only when checkvalue altered it.
 			CType(sender, System.Windows.Forms.TextBox).Text = S
 			
